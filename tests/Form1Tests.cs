@@ -51,4 +51,18 @@ public class Form1Tests
         form.ShowToolStripMenuItem.PerformClick();
         Assert.True(form.Visible);
     }
+
+    [Fact]
+    public void EjectAndCloseFromButtonsAndTrayShowTheStatus()
+    {
+        var form = ShownForm1();
+        form.Button1.PerformClick();
+        Assert.Equal("Ejected", form.Label2.Text);
+        form.Button2.PerformClick();
+        Assert.Equal("Closed", form.Label2.Text);
+        form.EjectToolStripMenuItem.PerformClick();
+        Assert.Equal("Ejected", form.Label2.Text);
+        form.CloseToolStripMenuItem.PerformClick();
+        Assert.Equal("Closed", form.Label2.Text);
+    }
 }

@@ -31,7 +31,7 @@ namespace Disc_Ejector_Lite
 
         private void Button2_Click(object sender, EventArgs e)
         {
-            string SendStr = "set cdaudio door close";
+            string SendStr = "set cdaudio door closed";
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
@@ -93,7 +93,7 @@ namespace Disc_Ejector_Lite
 
         private void CloseToolStripMenuItem_Click(object sender, EventArgs e)
         {
-            string SendStr = "set cdaudio door close";
+            string SendStr = "set cdaudio door closed";
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
