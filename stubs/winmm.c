@@ -2,8 +2,11 @@
    It holds only the one function that Form1 calls, mciSendStringA, and stands in
    for the CD drive: it takes the MCI commands "set cdaudio door open" and
    "set cdaudio door closed" (in any case), keeps the tray's state and prints it
-   on standard error. Build: gcc -shared -fPIC -o stubs/libwinmm.so stubs/winmm.c */
+   on standard error. With WINMM_NO_CDAUDIO set in the environment it stands in
+   for a machine with no CD drive and refuses every cdaudio command.
+   Build: gcc -shared -fPIC -o stubs/libwinmm.so stubs/winmm.c */
 #include <stdio.h>
+#include <stdlib.h>
 #include <strings.h>
 
 #define MCIERR_UNRECOGNIZED_KEYWORD 259
@@ -19,7 +22,7 @@ int mciSendStringA(const char *command, char *returnString, int returnLength, in
 
     if (n < 1 || strcasecmp(verb, "set") != 0)
         return MCIERR_UNRECOGNIZED_COMMAND;
-    if (n < 2 || strcasecmp(device, "cdaudio") != 0)
+    if (n < 2 || strcasecmp(device, "cdaudio") != 0 || getenv("WINMM_NO_CDAUDIO"))
         return MCIERR_INVALID_DEVICE_NAME;
     if (n != 4 || strcasecmp(item, "door") != 0)
         return MCIERR_UNRECOGNIZED_KEYWORD;
