@@ -64,5 +64,19 @@ public class Form1Tests
         Assert.Equal("Ejected", form.Label2.Text);
         form.CloseToolStripMenuItem.PerformClick();
         Assert.Equal("Closed", form.Label2.Text);
+
+        Environment.SetEnvironmentVariable("WINMM_NO_CDAUDIO", "1");
+        try
+        {
+            foreach (var send in new Action[] { form.Button1.PerformClick, form.Button2.PerformClick, form.EjectToolStripMenuItem.PerformClick, form.CloseToolStripMenuItem.PerformClick })
+            {
+                send();
+                Assert.EndsWith(" failed", form.Label2.Text);
+            }
+        }
+        finally
+        {
+            Environment.SetEnvironmentVariable("WINMM_NO_CDAUDIO", null);
+        }
     }
 }

@@ -24,9 +24,10 @@ namespace Disc_Ejector_Lite
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
-            mciSendString(ref SendStr, ref RetStr, 0, 0);
-
-            Label2.Text = "Ejected";
+            if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
+                Label2.Text = "Ejected";
+            else
+                Label2.Text = "Eject failed";
         }
 
         private void Button2_Click(object sender, EventArgs e)
@@ -35,9 +36,10 @@ namespace Disc_Ejector_Lite
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
-            mciSendString(ref SendStr, ref RetStr, 0, 0);
-
-            Label2.Text = "Closed";
+            if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
+                Label2.Text = "Closed";
+            else
+                Label2.Text = "Close failed";
         }
 
         [MethodImpl(MethodImplOptions.NoOptimization | MethodImplOptions.NoInlining)]
@@ -86,9 +88,10 @@ namespace Disc_Ejector_Lite
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
-            mciSendString(ref SendStr, ref RetStr, 0, 0);
-
-            Label2.Text = "Ejected";
+            if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
+                Label2.Text = "Ejected";
+            else
+                Label2.Text = "Eject failed";
         }
 
         private void CloseToolStripMenuItem_Click(object sender, EventArgs e)
@@ -97,9 +100,10 @@ namespace Disc_Ejector_Lite
             string RetStr = Conversions.ToString(0);
 
             // Send the mci string
-            mciSendString(ref SendStr, ref RetStr, 0, 0);
-
-            Label2.Text = "Closed";
+            if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
+                Label2.Text = "Closed";
+            else
+                Label2.Text = "Close failed";
         }
 
         private void AboutToolStripMenuItem_Click(object sender, EventArgs e)
