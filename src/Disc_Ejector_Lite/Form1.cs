@@ -21,7 +21,7 @@ namespace Disc_Ejector_Lite
         private void Button1_Click(object sender, EventArgs e)
         {
             string SendStr = "set cdaudio door open";
-            string RetStr = Conversions.ToString(0);
+            string RetStr = "0";
 
             // Send the mci string
             if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
@@ -33,7 +33,7 @@ namespace Disc_Ejector_Lite
         private void Button2_Click(object sender, EventArgs e)
         {
             string SendStr = "set cdaudio door closed";
-            string RetStr = Conversions.ToString(0);
+            string RetStr = "0";
 
             // Send the mci string
             if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
@@ -85,7 +85,7 @@ namespace Disc_Ejector_Lite
         private void EjectToolStripMenuItem_Click(object sender, EventArgs e)
         {
             string SendStr = "set cdaudio door open";
-            string RetStr = Conversions.ToString(0);
+            string RetStr = "0";
 
             // Send the mci string
             if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
@@ -97,7 +97,7 @@ namespace Disc_Ejector_Lite
         private void CloseToolStripMenuItem_Click(object sender, EventArgs e)
         {
             string SendStr = "set cdaudio door closed";
-            string RetStr = Conversions.ToString(0);
+            string RetStr = "0";
 
             // Send the mci string
             if (mciSendString(ref SendStr, ref RetStr, 0, 0) == 0)
