@@ -1,6 +1,5 @@
 using Microsoft.VisualBasic.CompilerServices;
 using System;
-using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
 using System.Windows.Forms;
 
@@ -42,7 +41,6 @@ namespace Disc_Ejector_Lite
                 Label2.Text = "Close failed";
         }
 
-        [MethodImpl(MethodImplOptions.NoOptimization | MethodImplOptions.NoInlining)]
         private void Button3_Click(object sender, EventArgs e)
         {
             switch (MessageBox.Show("Minimize to System Tray?", "Disc Ejector Lite", MessageBoxButtons.YesNo, MessageBoxIcon.Information))
@@ -112,7 +110,6 @@ namespace Disc_Ejector_Lite
             Opacity = 0.5;
         }
 
-        [MethodImpl(MethodImplOptions.NoOptimization | MethodImplOptions.NoInlining)]
         private void ExitToolStripMenuItem_Click(object sender, EventArgs e)
         {
             ProjectData.EndApp();
