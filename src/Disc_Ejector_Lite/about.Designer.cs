@@ -52,7 +52,7 @@ namespace Disc_Ejector_Lite
             // about
             // 
             this.AcceptButton = Button1;
-            this.AutoScaleDimensions = new SizeF((float)6.0f, (float)13.0f);
+            this.AutoScaleDimensions = new SizeF(6F, 13F);
             this.AutoScaleMode = AutoScaleMode.Font;
             this.ClientSize = new Size(284, 81);
             this.Controls.Add(Button1);
